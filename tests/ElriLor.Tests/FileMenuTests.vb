@@ -1,0 +1,126 @@
+Public Class FileMenuTests
+
+    Private Const Telemetry As String = "noise before" & vbCrLf & "KIWI 0FA3 0A35 1F 7" & vbCrLf & "more noise" & vbCrLf &
+        "KIWI 1000 0C03 20 3" & vbCrLf & "trailing noise, no frame" & vbCrLf
+
+    Private Shared Function TempFile() As String
+        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+    End Function
+
+    <Fact>
+    Sub OpenLoadsFileAndDecodesTheFrameKiwiStopsAt()
+        Dim name = TempFile()
+        File.WriteAllText(name, Telemetry)
+        Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept(name))
+            f.PasteToolStripMenuItem.PerformClick()
+            Assert.Equal("0FA3", f.Data1.Text)
+            Assert.Equal("14.77", f.BatteryV.Text)
+            Assert.Equal("7", f.ROMID.Text)
+            Assert.StartsWith("KIWI 0FA3", f.Input.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub StepGoesToTheNextFrameThenReportsTheEnd()
+        Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept())
+            CWBeacon.TLMInput = Telemetry
+            f.FrameStep.PerformClick()
+            Assert.Equal("0FA3", f.Data1.Text)
+            f.FrameStep.PerformClick()
+            Assert.Equal("1000", f.Data1.Text)
+            Assert.Equal("On", f.Fast.Text)
+            Assert.Empty(d.Titles)
+            f.FrameStep.PerformClick()
+            Assert.Equal({"Load Result"}, d.Titles)
+            Assert.Equal("1000", f.Data1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub PasteDecodesTheFrameOnTheClipboard()
+        Using f = Dialogs.NewForm()
+            Clipboard.SetText("KIWI 1000 0C03 20 3")
+            f.PasteToolStripMenuItem1.PerformClick()
+            Assert.Equal("1000", f.Data1.Text)
+            Assert.Equal("0C03", f.Data2.Text)
+            Assert.Equal("15.11", f.BatteryV.Text)
+            Assert.Equal("32", f.Message.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub SaveInputAppendsTheFrameLineAndShowsIt()
+        Using f = Dialogs.NewForm()
+            CWBeacon.SaveIP = "KIWI 1000 0C03 20 3" & vbCrLf
+            f.Data1.Text = "0FA3"
+            f.Data2.Text = "0A35"
+            f.Data3.Text = "1F"
+            f.Data4.Text = "7"
+            f.SaveInput.PerformClick()
+            Dim saved = "KIWI 1000 0C03 20 3" & vbCrLf & "KIWI 0FA3 0A35 1F 7" & vbCrLf
+            Assert.Equal(saved, CWBeacon.SaveIP)
+            Assert.Equal(saved, f.Input.Text)
+        End Using
+    End Sub
+
+    ' Each save answers the file dialog, the prompt to create the file, then "Text written to file".
+    <Fact>
+    Sub SaveInputToFileWritesTheSavedInput()
+        Dim name = TempFile()
+        Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept(name), Dialogs.Accept(), Dialogs.Accept())
+            CWBeacon.SaveIP = "KIWI 0FA3 0A35 1F 7" & vbCrLf
+            f.SaveToolStripMenuItem.PerformClick()
+            Assert.Equal(3, d.Titles.Count)
+            Assert.Equal("KIWI 0FA3 0A35 1F 7" & vbCrLf, File.ReadAllText(name))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub SaveResultsWritesAllDecodesSoFar()
+        Dim name = TempFile()
+        Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept(name), Dialogs.Accept(), Dialogs.Accept())
+            f.Input.Text = "KIWI 0FA3 0A35 1F 7"
+            f.Decode1.PerformClick()
+            f.Input.Text = "KIWI 1000 0C03 20 3"
+            f.Decode1.PerformClick()
+            f.SaveAsToolStripMenuItem.PerformClick()
+            Assert.Equal(CWBeacon.AllResults, File.ReadAllText(name))
+            Assert.Equal(3, File.ReadAllLines(name).Length)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub PrintSendsTheResultsToTheDefaultPrinter()
+        Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), New String() {})
+        Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept())
+            f.Input.Text = "KIWI 0FA3 0A35 1F 7"
+            f.Decode1.PerformClick()
+            f.PrintToolStripMenuItem.PerformClick()
+            Assert.Equal({"Print"}, d.Titles)
+        End Using
+        Dim text = ""
+        For i = 1 To 60
+            Threading.Thread.Sleep(500)
+            Dim pdf = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf").Except(before).FirstOrDefault(), Nothing)
+            If pdf IsNot Nothing Then
+                Threading.Thread.Sleep(500)
+                Using p = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    text = p.StandardOutput.ReadToEnd()
+                End Using
+                Exit For
+            End If
+        Next
+        Assert.Contains("Battery Voltage = 14.77", text)
+    End Sub
+
+    <Fact>
+    Sub ExitButtonAndMenuCloseTheForm()
+        Dim f = Dialogs.NewForm()
+        f.Button2.PerformClick()
+        Assert.True(f.IsDisposed)
+        f = Dialogs.NewForm()
+        f.ExitToolStripMenuItem.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+End Class
