@@ -859,6 +859,7 @@ Partial Class CWBeacon
         '
         'PrintDialog1
         '
+        Me.PrintDialog1.Document = Me.PrintDocument1
         Me.PrintDialog1.UseEXDialog = True
         '
         'PrintDocument1

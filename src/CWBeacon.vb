@@ -497,12 +497,12 @@ Done:
 
     ''' <summary>
     ''' Frame layout is "KIWI hhhh hhhh hh h": Data1 at 5-8, Data2 at 10-13, Data3 at 15-16, Data4
-    ''' at 18. Substring throws while the text is shorter than 19 characters, which includes typing
-    ''' a frame key by key.
+    ''' at 18. The text is sliced only once it holds a whole frame of 19 characters.
     ''' </summary>
     Private Sub Input_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Input.TextChanged
         TLMInput = Input.Text
         TLM0Input = Input.Text
+        If Len(TLMInput) < 19 Then Exit Sub
         HexInput1 = TLMInput.Substring(5, 4)
         HexInput2 = TLMInput.Substring(10, 4)
         HexInput3 = TLMInput.Substring(15, 2)
@@ -519,16 +519,12 @@ Done:
             s.Dispose()
             Input.Text = TLMInput
             TLM0Input = TLMInput
+            Kiwi()
         End If
-
-        ' Runs whether or not a file was chosen, so a cancelled dialog continues scanning the text
-        ' already in TLMInput.
-        Kiwi()
     End Sub
 
     Private Sub FrameStep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrameStep.Click
-        ' Same limit as in Kiwi. This removes one character, and Kiwi removes another before its
-        ' own test.
+        ' Removes one character to move off the current frame; Kiwi then scans from there.
         If Len(TLMInput) < 21 Then
             MessageBox.Show("End Of TLM File Reached", "Load Result")
         Else
@@ -882,21 +878,18 @@ Done:
     End Sub
 
     ''' <summary>
-    ''' Scans forward for the next frame. It drops one character, then tests for "KIWI" at the head,
-    ''' and repeats until a match is decoded or fewer than 21 characters remain. Because a character
-    ''' is always dropped first, a frame already at the head is passed over in favour of the next
-    ''' one.
+    ''' Scans forward for the next frame. It tests for "KIWI" at the head, and drops one character
+    ''' and repeats until a match is decoded or fewer than 19 characters remain.
     ''' </summary>
     Sub Kiwi()
 StepNext:
-        ' Removing one character leaves at least 20, enough for Substring(18, 1), which needs 19.
-        If Len(TLMInput) < 21 Then
+        ' A whole frame needs 19 characters, as Substring(18, 1) does.
+        If Len(TLMInput) < 19 Then
             MessageBox.Show("End Of TLM File Reached", "Load Result")
             GoTo Done
         End If
 
-        TLMInput = TLMInput.Remove(0, 1)
-        ' Fires Input_TextChanged, which slices the new head before the "KIWI" test below.
+        ' Fires Input_TextChanged, which slices the head before the "KIWI" test below.
         Input.Text = TLMInput
 
         If TLMInput.Substring(0, 4) = "KIWI" Then
@@ -911,6 +904,7 @@ StepNext:
             Decode()
             GoTo Done
         Else
+            TLMInput = TLMInput.Remove(0, 1)
             GoTo StepNext
         End If
 

@@ -32,9 +32,11 @@ Public Class DecodeTests
     End Sub
 
     <Fact>
-    Sub FrameAtHeadOfFileInputLoadsTheFields()
+    Sub FrameTypedKeyByKeyIntoFileInputDecodes()
         Using f = Dialogs.NewForm()
-            f.Input.Text = "KIWI 1000 0C03 20 3"
+            For i = 1 To 19
+                f.Input.Text = "KIWI 1000 0C03 20 3".Substring(0, i)
+            Next
             f.Decode1.PerformClick()
             Assert.Equal("15.11", f.BatteryV.Text)
             Assert.Equal("On", f.Fast.Text)

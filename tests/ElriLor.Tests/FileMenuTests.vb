@@ -1,18 +1,19 @@
 Public Class FileMenuTests
 
     Private Const Telemetry As String = "noise before" & vbCrLf & "KIWI 0FA3 0A35 1F 7" & vbCrLf & "more noise" & vbCrLf &
-        "KIWI 1000 0C03 20 3" & vbCrLf & "trailing noise, no frame" & vbCrLf
+        "KIWI 1000 0C03 20 3"
 
     Private Shared Function TempFile() As String
         Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
     End Function
 
     <Fact>
-    Sub OpenLoadsFileAndDecodesTheFrameKiwiStopsAt()
+    Sub OpenDecodesTheFrameAtTheHeadOfTheFile()
         Dim name = TempFile()
-        File.WriteAllText(name, Telemetry)
-        Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept(name))
+        File.WriteAllText(name, "KIWI 0FA3 0A35 1F 7" & vbCrLf & "noise 123 xx" & vbCrLf)
+        Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept(name), Dialogs.Accept())
             f.PasteToolStripMenuItem.PerformClick()
+            Assert.Equal(1, d.Titles.Count)
             Assert.Equal("0FA3", f.Data1.Text)
             Assert.Equal("14.77", f.BatteryV.Text)
             Assert.Equal("7", f.ROMID.Text)
@@ -21,7 +22,29 @@ Public Class FileMenuTests
     End Sub
 
     <Fact>
-    Sub StepGoesToTheNextFrameThenReportsTheEnd()
+    Sub CancelledOpenChangesNothing()
+        Using f = Dialogs.NewForm(), d As New Dialogs(Sub(dialog) dialog.CancelButton.PerformClick(), Dialogs.Accept())
+            CWBeacon.TLMInput = Telemetry
+            f.Input.Text = Telemetry
+            f.PasteToolStripMenuItem.PerformClick()
+            Assert.Equal(1, d.Titles.Count)
+            Assert.Equal("", f.Data1.Text)
+            Assert.Equal(Telemetry, f.Input.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub FileShorterThanAFrameReportsTheEnd()
+        Dim name = TempFile()
+        File.WriteAllText(name, "KIWI")
+        Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept(name), Dialogs.Accept())
+            f.PasteToolStripMenuItem.PerformClick()
+            Assert.Equal("Load Result", d.Titles(1))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub StepGoesToTheNextFrameUpToTheLastThenReportsTheEnd()
         Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept())
             CWBeacon.TLMInput = Telemetry
             f.FrameStep.PerformClick()
@@ -89,11 +112,23 @@ Public Class FileMenuTests
         End Using
     End Sub
 
+    Private Shared Function Run(program As String, arguments As String) As String
+        Using p = Process.Start(New ProcessStartInfo(program, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return p.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
+    ' The printer stand-in's default queue is "PDF"; the dialog picks its second queue, "Second".
     <Fact>
-    Sub PrintSendsTheResultsToTheDefaultPrinter()
+    Sub PrintSendsTheResultsToThePrinterChosenInTheDialog()
         Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim before = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), New String() {})
-        Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept())
+        Dim jobsBefore = Run("lpstat", "-W completed -o Second")
+        Dim choose = Sub(dialog As Form)
+                         dialog.Controls.OfType(Of GroupBox)().First().Controls.OfType(Of ComboBox)().First().SelectedItem = "Second"
+                         CType(dialog.AcceptButton, Button).PerformClick()
+                     End Sub
+        Using f = Dialogs.NewForm(), d As New Dialogs(choose)
             f.Input.Text = "KIWI 0FA3 0A35 1F 7"
             f.Decode1.PerformClick()
             f.PrintToolStripMenuItem.PerformClick()
@@ -105,13 +140,12 @@ Public Class FileMenuTests
             Dim pdf = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf").Except(before).FirstOrDefault(), Nothing)
             If pdf IsNot Nothing Then
                 Threading.Thread.Sleep(500)
-                Using p = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    text = p.StandardOutput.ReadToEnd()
-                End Using
+                text = Run("pdftotext", """" & pdf & """ -")
                 Exit For
             End If
         Next
         Assert.Contains("Battery Voltage = 14.77", text)
+        Assert.NotEqual(jobsBefore, Run("lpstat", "-W completed -o Second"))
     End Sub
 
     <Fact>
