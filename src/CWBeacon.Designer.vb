@@ -855,7 +855,7 @@ Partial Class CWBeacon
         '
         Me.SaveFD1.CreatePrompt = True
         Me.SaveFD1.DefaultExt = "txt"
-        Me.SaveFD1.Filter = """Text files (*.txt)|*.txt|All files (*.*)|*.*"""
+        Me.SaveFD1.Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
         '
         'PrintDialog1
         '
@@ -869,7 +869,7 @@ Partial Class CWBeacon
         '
         Me.SaveFD2.CreatePrompt = True
         Me.SaveFD2.DefaultExt = "txt"
-        Me.SaveFD2.Filter = """Text files (*.txt)|*.txt|All files (*.*)|*.*"""
+        Me.SaveFD2.Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
         '
         'CWBeacon
         '

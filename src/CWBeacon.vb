@@ -512,7 +512,7 @@ Done:
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim s As FileStream
-            s = New FileStream(OpenFileDialog1.FileName, FileMode.Open)
+            s = New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
             Dim r As New StreamReader(s)
             TLMInput = r.ReadToEnd
             r.Dispose()
@@ -535,16 +535,16 @@ Done:
     End Sub
 
     ''' <summary>
-    ''' Decodes HexInput1..4 into the display and appends one line to Results. HexInput1 and
-    ''' HexInput2 need at least 4 characters and HexInput3 at least 2, or Substring throws.
+    ''' Decodes HexInput1..4 into the display and appends one line to Results. A field that is
+    ''' empty or has too few characters shows Error.
     ''' </summary>
     Sub Decode()
 
         ' The first character is the most significant nibble, so it goes into H4.
-        H4 = HexInput1.Substring(0, 1)
-        H3 = HexInput1.Substring(1, 1)
-        H2 = HexInput1.Substring(2, 1)
-        H1 = HexInput1.Substring(3, 1)
+        H4 = Mid(HexInput1, 1, 1)
+        H3 = Mid(HexInput1, 2, 1)
+        H2 = Mid(HexInput1, 3, 1)
+        H1 = Mid(HexInput1, 4, 1)
         Convert()
 
         If DataError = "Error" Then
@@ -566,10 +566,10 @@ Done:
             BatteryV.BackColor = System.Drawing.Color.White
         End If
 
-        H4 = HexInput2.Substring(0, 1)
-        H3 = HexInput2.Substring(1, 1)
-        H2 = HexInput2.Substring(2, 1)
-        H1 = HexInput2.Substring(3, 1)
+        H4 = Mid(HexInput2, 1, 1)
+        H3 = Mid(HexInput2, 2, 1)
+        H2 = Mid(HexInput2, 3, 1)
+        H1 = Mid(HexInput2, 4, 1)
         BinConvert()
 
         If DataBin = "Error" Then
@@ -770,8 +770,8 @@ Done:
         ' 31. The Integer 0 becomes the string "0" on assignment.
         H4 = 0
         H3 = 0
-        H2 = HexInput3.Substring(0, 1)
-        H1 = HexInput3.Substring(1, 1)
+        H2 = Mid(HexInput3, 1, 1)
+        H1 = Mid(HexInput3, 2, 1)
         Convert()
 
         If DataError = "Error" Then
@@ -813,9 +813,10 @@ Done:
 
     Private Sub PasteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem1.Click
         ' The parse below reads from the start of the box, so the pasted frame must sit at the
-        ' beginning of Input.
+        ' beginning of Input. A text shorter than a frame is left undecoded.
         Input.Paste()
         TLMInput = Input.Text
+        If Len(TLMInput) < 19 Then Exit Sub
         HexInput1 = TLMInput.Substring(5, 4)
         Data1.Text = HexInput1
         HexInput2 = TLMInput.Substring(10, 4)
@@ -833,9 +834,13 @@ Done:
         ' Written in the frame layout so Kiwi and Input_TextChanged can parse saved lines again.
         TLMInputSave = "KIWI " + Data1.Text + " " + Data2.Text + " " + Data3.Text + " " + Data4.Text + vbCrLf
         SaveIP = SaveIP + TLMInputSave
-        ' Setting Input.Text fires Input_TextChanged, which reloads HexInput1..4 from the first
-        ' saved line, not the one just added.
+        ' Setting Input.Text fires Input_TextChanged, which loads HexInput1..4 from the first saved
+        ' line, so they are set back to the boxes' values for the next Decode.
         Input.Text = SaveIP
+        HexInput1 = Data1.Text
+        HexInput2 = Data2.Text
+        HexInput3 = Data3.Text
+        HexInput4 = Data4.Text
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click

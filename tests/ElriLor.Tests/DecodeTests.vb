@@ -77,6 +77,14 @@ Public Class DecodeTests
             Assert.Equal("14.77", f.BatteryV.Text)
             Assert.Equal(Color.White, f.BatteryV.BackColor)
         End Using
+        ' Data #1 never edited, Data #2 and #3 one digit short.
+        CWBeacon.HexInput1 = Nothing
+        Using f = Decoded("", "0A3", "1", "7")
+            Assert.Equal("Error", f.BatteryV.Text)
+            Assert.Equal("Error", f.Mode.Text)
+            Assert.Equal("Error", f.Message.Text)
+            Assert.Equal("7", f.ROMID.Text)
+        End Using
     End Sub
 
     <Theory>

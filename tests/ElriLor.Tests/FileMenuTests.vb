@@ -11,7 +11,9 @@ Public Class FileMenuTests
     Sub OpenDecodesTheFrameAtTheHeadOfTheFile()
         Dim name = TempFile()
         File.WriteAllText(name, "KIWI 0FA3 0A35 1F 7" & vbCrLf & "noise 123 xx" & vbCrLf)
-        Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept(name), Dialogs.Accept())
+        ' Another program still has the file open for writing.
+        Using w As New FileStream(name, FileMode.Open, FileAccess.Write, FileShare.Read),
+              f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept(name), Dialogs.Accept())
             f.PasteToolStripMenuItem.PerformClick()
             Assert.Equal(1, d.Titles.Count)
             Assert.Equal("0FA3", f.Data1.Text)
@@ -68,6 +70,11 @@ Public Class FileMenuTests
             Assert.Equal("0C03", f.Data2.Text)
             Assert.Equal("15.11", f.BatteryV.Text)
             Assert.Equal("32", f.Message.Text)
+            f.Input.Text = ""
+            Clipboard.SetText("KIWI 10")
+            f.PasteToolStripMenuItem1.PerformClick()
+            Assert.Equal("KIWI 10", f.Input.Text)
+            Assert.Equal("1000", f.Data1.Text)
         End Using
     End Sub
 
@@ -83,6 +90,8 @@ Public Class FileMenuTests
             Dim saved = "KIWI 1000 0C03 20 3" & vbCrLf & "KIWI 0FA3 0A35 1F 7" & vbCrLf
             Assert.Equal(saved, CWBeacon.SaveIP)
             Assert.Equal(saved, f.Input.Text)
+            f.Decode1.PerformClick()
+            Assert.Equal("14.77", f.BatteryV.Text)
         End Using
     End Sub
 
