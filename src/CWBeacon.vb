@@ -263,7 +263,7 @@ Bugger:
         DataError = "Error"
 
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub ExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
         Me.Close()
     End Sub
 
@@ -279,7 +279,7 @@ Bugger:
         HexInput4 = Data4.Text
     End Sub
 
-    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         AboutBox1.ShowDialog()
     End Sub
 
@@ -509,7 +509,7 @@ Done:
         HexInput4 = TLMInput.Substring(18, 1)
     End Sub
 
-    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim s As FileStream
             s = New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
@@ -811,7 +811,7 @@ Done:
         AllResults = "DravoTor CW Telemetry Results:" + Results
     End Sub
 
-    Private Sub PasteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem1.Click
+    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
         ' The parse below reads from the start of the box, so the pasted frame must sit at the
         ' beginning of Input. A text shorter than a frame is left undecoded.
         Input.Paste()
@@ -857,7 +857,7 @@ Done:
         MsgBox("Text written to file")
     End Sub
 
-    Private Sub SaveResultstofileToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
+    Private Sub SaveResultstofileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveResultstofileToolStripMenuItem.Click
         If SaveFD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         ' Set after the dialog has returned, so it affects only later ShowDialog calls.
         SaveFD2.OverwritePrompt = True
@@ -874,7 +874,7 @@ Done:
         Me.Close()
     End Sub
 
-    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
+    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
         Dim myPath As String
         ' Relative path, resolved against the current working directory. Process.Start opens it
         ' with the associated program.

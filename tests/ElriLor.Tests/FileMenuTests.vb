@@ -14,7 +14,7 @@ Public Class FileMenuTests
         ' Another program still has the file open for writing.
         Using w As New FileStream(name, FileMode.Open, FileAccess.Write, FileShare.Read),
               f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept(name), Dialogs.Accept())
-            f.PasteToolStripMenuItem.PerformClick()
+            f.OpenToolStripMenuItem.PerformClick()
             Assert.Equal(1, d.Titles.Count)
             Assert.Equal("0FA3", f.Data1.Text)
             Assert.Equal("14.77", f.BatteryV.Text)
@@ -28,7 +28,7 @@ Public Class FileMenuTests
         Using f = Dialogs.NewForm(), d As New Dialogs(Sub(dialog) dialog.CancelButton.PerformClick(), Dialogs.Accept())
             CWBeacon.TLMInput = Telemetry
             f.Input.Text = Telemetry
-            f.PasteToolStripMenuItem.PerformClick()
+            f.OpenToolStripMenuItem.PerformClick()
             Assert.Equal(1, d.Titles.Count)
             Assert.Equal("", f.Data1.Text)
             Assert.Equal(Telemetry, f.Input.Text)
@@ -40,7 +40,7 @@ Public Class FileMenuTests
         Dim name = TempFile()
         File.WriteAllText(name, "KIWI")
         Using f = Dialogs.NewForm(), d As New Dialogs(Dialogs.Accept(name), Dialogs.Accept())
-            f.PasteToolStripMenuItem.PerformClick()
+            f.OpenToolStripMenuItem.PerformClick()
             Assert.Equal("Load Result", d.Titles(1))
         End Using
     End Sub
@@ -65,14 +65,14 @@ Public Class FileMenuTests
     Sub PasteDecodesTheFrameOnTheClipboard()
         Using f = Dialogs.NewForm()
             Clipboard.SetText("KIWI 1000 0C03 20 3")
-            f.PasteToolStripMenuItem1.PerformClick()
+            f.PasteToolStripMenuItem.PerformClick()
             Assert.Equal("1000", f.Data1.Text)
             Assert.Equal("0C03", f.Data2.Text)
             Assert.Equal("15.11", f.BatteryV.Text)
             Assert.Equal("32", f.Message.Text)
             f.Input.Text = ""
             Clipboard.SetText("KIWI 10")
-            f.PasteToolStripMenuItem1.PerformClick()
+            f.PasteToolStripMenuItem.PerformClick()
             Assert.Equal("KIWI 10", f.Input.Text)
             Assert.Equal("1000", f.Data1.Text)
         End Using
@@ -115,7 +115,7 @@ Public Class FileMenuTests
             f.Decode1.PerformClick()
             f.Input.Text = "KIWI 1000 0C03 20 3"
             f.Decode1.PerformClick()
-            f.SaveAsToolStripMenuItem.PerformClick()
+            f.SaveResultstofileToolStripMenuItem.PerformClick()
             Assert.Equal(CWBeacon.AllResults, File.ReadAllText(name))
             Assert.Equal(3, File.ReadAllLines(name).Length)
         End Using
@@ -160,7 +160,7 @@ Public Class FileMenuTests
     <Fact>
     Sub ExitButtonAndMenuCloseTheForm()
         Dim f = Dialogs.NewForm()
-        f.Button2.PerformClick()
+        f.ExitButton.PerformClick()
         Assert.True(f.IsDisposed)
         f = Dialogs.NewForm()
         f.ExitToolStripMenuItem.PerformClick()

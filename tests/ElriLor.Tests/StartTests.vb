@@ -23,7 +23,7 @@ Public Class StartTests
                                                           about = CType(box, AboutBox1)
                                                           about.OKButton.PerformClick()
                                                       End Sub)
-            f.AboutToolStripMenuItem1.PerformClick()
+            f.AboutToolStripMenuItem.PerformClick()
             ' My.Application.Info reads the entry assembly: here the test runner, in use ElriLor.
             Assert.StartsWith("About ", Assert.Single(d.Titles))
             Assert.StartsWith("Version ", about.LabelVersion.Text)
