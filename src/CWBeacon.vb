@@ -584,7 +584,7 @@ Done:
             Dim RxSW As String
             Dim TxSW As String
             Dim Beacon As String
-            Dim Receiver As String
+            Dim FMTxSW As String
             Dim Morse As String
             Dim PacketSW As String
             Dim TLMMode As String
@@ -652,14 +652,14 @@ Done:
             End If
 
 
-            ' Index 12 is bit 3; it drives the FMTx box.
-            Receiver = bin.Substring(12, 1)
-            If Receiver = "1" Then
+            ' Index 12 is bit 3.
+            FMTxSW = bin.Substring(12, 1)
+            If FMTxSW = "1" Then
                 FMTx.Text = "On"
                 FMTx.BackColor = System.Drawing.Color.Green
             End If
 
-            If Receiver = "0" Then
+            If FMTxSW = "0" Then
                 FMTx.Text = ""
                 FMTx.BackColor = System.Drawing.Color.Red
             End If
