@@ -767,9 +767,9 @@ Done:
         End If
 
         ' Zeroing the upper nibbles limits the result to one byte, 0-255: "1F" gives 1*16 + 15 =
-        ' 31. The Integer 0 becomes the string "0" on assignment.
-        H4 = 0
-        H3 = 0
+        ' 31.
+        H4 = "0"
+        H3 = "0"
         H2 = Mid(HexInput3, 1, 1)
         H1 = Mid(HexInput3, 2, 1)
         Convert()
@@ -781,9 +781,9 @@ Done:
             Message.Text = D
         End If
 
-        H4 = 0
-        H3 = 0
-        H2 = 0
+        H4 = "0"
+        H3 = "0"
+        H2 = "0"
         ' The whole Data4 text goes into H1, so it must be exactly one hex character. "1A" or an
         ' empty box matches no digit and shows Error.
         H1 = HexInput4
@@ -797,12 +797,7 @@ Done:
         End If
 
         ' Values are read back from the text boxes, so a failed field is logged as "Error".
-        Dim BattV As String = BatteryV.Text
-        Dim Mod1 As String = Mode.Text
-        Dim Mess As String = Message.Text
-        Dim ID1 As String = ROMID.Text
-
-        NewResults = "Battery Voltage = " + BattV + " Mode = " + Mod1 + " Last Message Number = " + Mess + " ROMID = " + ID1
+        NewResults = "Battery Voltage = " + BatteryV.Text + " Mode = " + Mode.Text + " Last Message Number = " + Message.Text + " ROMID = " + ROMID.Text
 
         ' Results grows for the whole session and starts with a line break. AllResults is rebuilt
         ' from it each time and is what Save Results and Print use.
@@ -829,11 +824,8 @@ Done:
     End Sub
 
     Private Sub SaveInput_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveInput.Click
-        Dim TLMInputSave As String
-
         ' Written in the frame layout so Kiwi and Input_TextChanged can parse saved lines again.
-        TLMInputSave = "KIWI " + Data1.Text + " " + Data2.Text + " " + Data3.Text + " " + Data4.Text + vbCrLf
-        SaveIP = SaveIP + TLMInputSave
+        SaveIP = SaveIP + "KIWI " + Data1.Text + " " + Data2.Text + " " + Data3.Text + " " + Data4.Text + vbCrLf
         ' Setting Input.Text fires Input_TextChanged, which loads HexInput1..4 from the first saved
         ' line, so they are set back to the boxes' values for the next Decode.
         Input.Text = SaveIP
@@ -849,9 +841,7 @@ Done:
         ' StreamWriter(path) replaces an existing file.
         SaveFD1.OverwritePrompt = True
         Dim w As StreamWriter
-        Dim s As String
-        s = SaveFD1.FileName
-        w = New StreamWriter(s)
+        w = New StreamWriter(SaveFD1.FileName)
         w.Write(SaveIP)
         w.Close()
         MsgBox("Text written to file")
@@ -862,9 +852,7 @@ Done:
         ' Set after the dialog has returned, so it affects only later ShowDialog calls.
         SaveFD2.OverwritePrompt = True
         Dim w As StreamWriter
-        Dim s As String
-        s = SaveFD2.FileName
-        w = New StreamWriter(s)
+        w = New StreamWriter(SaveFD2.FileName)
         w.Write(AllResults)
         w.Close()
         MsgBox("Text written to file")
@@ -875,11 +863,9 @@ Done:
     End Sub
 
     Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
-        Dim myPath As String
         ' Relative path, resolved against the current working directory. Process.Start opens it
         ' with the associated program.
-        myPath = "DravoTor-CW2.htm"
-        System.Diagnostics.Process.Start(myPath)
+        System.Diagnostics.Process.Start("DravoTor-CW2.htm")
     End Sub
 
     ''' <summary>
